@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TabChargeService
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.18408"),  _
      System.SerializableAttribute(),  _
@@ -572,4 +571,3 @@ Namespace TabChargeService
         End Sub
     End Class
     
-End Namespace

@@ -2,7 +2,6 @@ Option Strict On
 Option Explicit On
 
 
-Namespace TabChargeService
     
     ''' <summary>
     ''' WCF service contract for the three charge operations. ConfigurationName must match the
@@ -92,4 +91,3 @@ Namespace TabChargeService
         Pounds
     End Enum
     
-End Namespace

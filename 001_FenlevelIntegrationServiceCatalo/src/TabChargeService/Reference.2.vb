@@ -2,7 +2,6 @@ Option Strict On
 Option Explicit On
 
 
-Namespace TabChargeService
 
     ''' <summary>
     ''' The ID wrapper types are structurally identical but kept separate, so each maps to its own
@@ -610,4 +609,3 @@ Namespace TabChargeService
             Return retVal.ReleaseReply
         End Function
     End Class
-End Namespace
