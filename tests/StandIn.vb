@@ -8,9 +8,9 @@ Public Class StandInFixture
 
     Private ReadOnly hosts As List(Of ServiceHost) = CourtStandIn.Program.Start(CourtStandIn.Program.DefaultBaseAddress)
     Public Sub New()
-        ' Mono's HTTP client now and then stalls on a reply that follows "100 Continue" (and Mono
-        ' does not read this setting from App.config).
-        System.Net.ServicePointManager.Expect100Continue = False
+        ' Under Mono the context a MsgBox installs stays on the test thread after it closes, and a
+        ' WCF reply posted to it waits for a message loop that no longer runs.
+        WindowsFormsSynchronizationContext.AutoInstall = False
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
