@@ -22,12 +22,36 @@ Public Module Program
 
     Private Function Open(ByVal service As Type, ByVal contract As Type, ByVal address As String) As ServiceHost
         Dim host As New ServiceHost(service)
-        host.AddServiceEndpoint(contract, New BasicHttpBinding(), address)
-        ' Served on pool threads, not through the synchronization context of the thread that opens it.
-        host.Description.Behaviors.Find(Of ServiceBehaviorAttribute)().UseSynchronizationContext = False
+        host.AddServiceEndpoint(contract, New BasicHttpBinding(), address).Behaviors.Add(New ClosingConnections())
         host.Open()
         Return host
     End Function
+
+    ''' <summary>
+    ''' Asks each client to close its connection after the reply. Mono's HTTP client, reusing a
+    ''' kept-alive connection from a thread that a MsgBox left with a WinForms synchronization
+    ''' context, can wait a minute for a reply it has already received.
+    ''' </summary>
+    Private Class ClosingConnections
+        Implements Description.IEndpointBehavior, Dispatcher.IDispatchMessageInspector
+        Public Sub ApplyDispatchBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal endpointDispatcher As Dispatcher.EndpointDispatcher) Implements Description.IEndpointBehavior.ApplyDispatchBehavior
+            endpointDispatcher.DispatchRuntime.MessageInspectors.Add(Me)
+        End Sub
+        Public Sub AddBindingParameters(ByVal endpoint As Description.ServiceEndpoint, ByVal bindingParameters As Channels.BindingParameterCollection) Implements Description.IEndpointBehavior.AddBindingParameters
+        End Sub
+        Public Sub ApplyClientBehavior(ByVal endpoint As Description.ServiceEndpoint, ByVal clientRuntime As Dispatcher.ClientRuntime) Implements Description.IEndpointBehavior.ApplyClientBehavior
+        End Sub
+        Public Sub Validate(ByVal endpoint As Description.ServiceEndpoint) Implements Description.IEndpointBehavior.Validate
+        End Sub
+        Public Function AfterReceiveRequest(ByRef request As Channels.Message, ByVal channel As IClientChannel, ByVal instanceContext As InstanceContext) As Object Implements Dispatcher.IDispatchMessageInspector.AfterReceiveRequest
+            Return Nothing
+        End Function
+        Public Sub BeforeSendReply(ByRef reply As Channels.Message, ByVal correlationState As Object) Implements Dispatcher.IDispatchMessageInspector.BeforeSendReply
+            Dim http As New Channels.HttpResponseMessageProperty()
+            http.Headers("Connection") = "close"
+            reply.Properties(Channels.HttpResponseMessageProperty.Name) = http
+        End Sub
+    End Class
 
     Public Sub Log(ByVal line As String)
         Console.WriteLine(Now.ToString("HH:mm:ss") & " " & line)

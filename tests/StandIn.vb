@@ -7,9 +7,10 @@ Public Class StandInFixture
     Implements IDisposable
 
     Private ReadOnly hosts As List(Of ServiceHost) = CourtStandIn.Program.Start(CourtStandIn.Program.DefaultBaseAddress)
+
     Public Sub New()
         ' Under Mono the context a MsgBox installs stays on the test thread after it closes, and a
-        ' WCF reply posted to it waits for a message loop that no longer runs.
+        ' WCF call made there may wait for a reply posted to a message loop that no longer runs.
         WindowsFormsSynchronizationContext.AutoInstall = False
     End Sub
 

@@ -1,0 +1,6 @@
+' Runs one short routine per service library against the court stand-in (start it first, see
+' README) and prints what comes back. SubmitTabCharge is TabChargeService's example.
+Public Module Program
+    Public Sub Main()
+    End Sub
+End Module
