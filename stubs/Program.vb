@@ -17,6 +17,7 @@ Public Module Program
     Public Function Start(ByVal baseAddress As String) As List(Of ServiceHost)
         Dim hosts As New List(Of ServiceHost)
         hosts.Add(Open(GetType(TabChargeStandIn), GetType(TabChargeService.ITabChargeService_3_3), baseAddress & "/TabChargeService_3_3"))
+        hosts.Add(Open(GetType(CriminalComplaintStandIn), GetType(CriminalComplaintService.ICriminalComplaintService_3_3), baseAddress & "/CriminalComplaintService_3_3"))
         Return hosts
     End Function
 
