@@ -2,6 +2,6 @@
 ' README) and prints what comes back. SubmitTabCharge is TabChargeService's example.
 Public Module Program
     Public Sub Main()
-        CriminalComplaintServiceExample.Run()
+        CriminalComplaintExample.Run()
     End Sub
 End Module

@@ -2,7 +2,7 @@
 ' court holds for it and releases that, printing what comes back.
 Imports Fenlevel.Integration.ServiceCatalog.Sample.v4.CriminalComplaintService
 
-Public Module CriminalComplaintServiceExample
+Public Module CriminalComplaintExample
     Public Sub Run()
         Dim client As New CriminalComplaintService_3_3Client("CriminalComplaintService_3_3_cu")
         Dim complaint As New CriminalComplaintDocument With {
