@@ -3,5 +3,6 @@
 Public Module Program
     Public Sub Main()
         CaseDocumentExample.Run()
+        CriminalComplaintExample.Run()
     End Sub
 End Module
