@@ -4,5 +4,6 @@ Public Module Program
     Public Sub Main()
         CaseDocumentExample.Run()
         CriminalComplaintExample.Run()
+        CitationExample.Run()
     End Sub
 End Module

@@ -19,6 +19,7 @@ Public Module Program
         hosts.Add(Open(GetType(TabChargeStandIn), GetType(TabChargeService.ITabChargeService_3_3), baseAddress & "/TabChargeService_3_3"))
         hosts.Add(Open(GetType(CaseDocumentStandIn), GetType(CaseDocumentService.ICaseDocumentService_3_2), baseAddress & "/CaseDocumentService_3_2"))
         hosts.Add(Open(GetType(CriminalComplaintStandIn), GetType(CriminalComplaintService.ICriminalComplaintService_3_3), baseAddress & "/CriminalComplaintService_3_3"))
+        hosts.Add(Open(GetType(CitationStandIn), GetType(CitationService.ICitationService_3_5), baseAddress & "/CitationService_3_5"))
         Return hosts
     End Function
 
