@@ -2,5 +2,6 @@
 ' README) and prints what comes back. SubmitTabCharge is TabChargeService's example.
 Public Module Program
     Public Sub Main()
+        CaseGetExample.Run()
     End Sub
 End Module

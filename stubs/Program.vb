@@ -17,6 +17,7 @@ Public Module Program
     Public Function Start(ByVal baseAddress As String) As List(Of ServiceHost)
         Dim hosts As New List(Of ServiceHost)
         hosts.Add(Open(GetType(TabChargeStandIn), GetType(TabChargeService.ITabChargeService_3_3), baseAddress & "/TabChargeService_3_3"))
+        hosts.Add(Open(GetType(CaseGetStandIn), GetType(CaseGetService.ICaseGetService_3_6), baseAddress & "/CaseGetService_3_6"))
         Return hosts
     End Function
 
