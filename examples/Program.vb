@@ -2,8 +2,9 @@
 ' README) and prints what comes back. SubmitTabCharge is TabChargeService's example.
 Public Module Program
     Public Sub Main()
+        CaseGetExample.Run()
         CaseDocumentExample.Run()
-        CriminalComplaintExample.Run()
         CitationExample.Run()
+        CriminalComplaintExample.Run()
     End Sub
 End Module

@@ -17,9 +17,10 @@ Public Module Program
     Public Function Start(ByVal baseAddress As String) As List(Of ServiceHost)
         Dim hosts As New List(Of ServiceHost)
         hosts.Add(Open(GetType(TabChargeStandIn), GetType(TabChargeService.ITabChargeService_3_3), baseAddress & "/TabChargeService_3_3"))
+        hosts.Add(Open(GetType(CaseGetStandIn), GetType(CaseGetService.ICaseGetService_3_6), baseAddress & "/CaseGetService_3_6"))
         hosts.Add(Open(GetType(CaseDocumentStandIn), GetType(CaseDocumentService.ICaseDocumentService_3_2), baseAddress & "/CaseDocumentService_3_2"))
-        hosts.Add(Open(GetType(CriminalComplaintStandIn), GetType(CriminalComplaintService.ICriminalComplaintService_3_3), baseAddress & "/CriminalComplaintService_3_3"))
         hosts.Add(Open(GetType(CitationStandIn), GetType(CitationService.ICitationService_3_5), baseAddress & "/CitationService_3_5"))
+        hosts.Add(Open(GetType(CriminalComplaintStandIn), GetType(CriminalComplaintService.ICriminalComplaintService_3_3), baseAddress & "/CriminalComplaintService_3_3"))
         Return hosts
     End Function
 
