@@ -27,6 +27,7 @@ Public Class SubmitTabCharge
            ' The endpoint name must match a client endpoint in the configuration file. Each
            ' method builds its own client.
            Dim objService As New TabChargeService.TabChargeService_3_3Client("TabChargeService_3_3_cu")
+           Try
 
            objService.ClientCredentials.UserName.UserName = USER_NAME
            objService.ClientCredentials.UserName.Password = PASSWORD
@@ -128,6 +129,9 @@ Public Class SubmitTabCharge
                    MsgBox("Message submitted (push)")
                End If
            End If
+           Finally
+               CloseService(objService)
+           End Try
        End Sub
 
        ''' <summary>
@@ -149,6 +153,7 @@ Public Class SubmitTabCharge
            Dim objSubmittingAgencyORI As TabChargeService.SubmittingAgencyORIType = Nothing
 
            Dim objService As New TabChargeService.TabChargeService_3_3Client("TabChargeService_3_3_cu")
+           Try
 
            objService.ClientCredentials.UserName.UserName = USER_NAME
            objService.ClientCredentials.UserName.Password = PASSWORD
@@ -185,6 +190,9 @@ Public Class SubmitTabCharge
                End If
                '-------------------------------------------------------------------------- 
            Loop
+           Finally
+               CloseService(objService)
+           End Try
        End Sub
 
         ''' <summary>
@@ -195,6 +203,7 @@ Public Class SubmitTabCharge
        Public Shared Sub ReleaseResponse(ByVal aobjPullReply As TabChargeService.PullReplyXml)
            ' This is a separate client with the same endpoint and credentials as the pull loop.
            Dim objService As New TabChargeService.TabChargeService_3_3Client("TabChargeService_3_3_cu")
+           Try
 
            objService.ClientCredentials.UserName.UserName = USER_NAME
            objService.ClientCredentials.UserName.Password = PASSWORD
@@ -212,5 +221,16 @@ Public Class SubmitTabCharge
 
            '*** Release the response message
            Dim objSuccess As TabChargeService.ReleaseReplyXml = objService.ReleaseHeldTabChargeDocumentResponse(objReleaseRequest)
+           Finally
+               CloseService(objService)
+           End Try
+       End Sub
+
+       Private Shared Sub CloseService(ByVal aobjService As ICommunicationObject)
+           If aobjService.State = CommunicationState.Faulted Then
+               aobjService.Abort()
+           Else
+               aobjService.Close()
+           End If
        End Sub
 End Class
